@@ -22,6 +22,7 @@ Public Class Form1
         Me.MaximizeBox = False
 
         Me.NameToolStripTextBox.Select()
+        Me.ActiveControl = Me.NameToolStripTextBox.Control
 
     End Sub
 
