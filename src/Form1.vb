@@ -28,14 +28,22 @@ Public Class Form1
 
     Private Sub Tabelle1BindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tabelle1BindingNavigatorSaveItem.Click
         Try
-            ' EndEdit commits the value still being typed into the current row; without it Update
-            ' would miss that edit.
+            ' ValidateChildren and EndEdit commit the value still being typed into the current row;
+            ' without them Update would miss that edit.
+            Me.ValidateChildren()
             Me.Tabelle1BindingSource.EndEdit()
             Me.Tabelle1TableAdapter.Update(Me.DbKontakteDataSet.Tabelle1)
         Catch ex As Exception
             ' Inside this Catch, Err.Number and Err.Description describe the caught exception.
             MsgBox(Err.Number & vbNewLine & Err.Description)
         End Try
+    End Sub
+
+    Private Sub Tabelle1BindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Tabelle1BindingSource.ListChanged
+        ' A contact added with the navigator is shown at once, so that its fields are typed into it.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+            Me.Tabelle1BindingSource.Position = e.NewIndex
+        End If
     End Sub
 
     Private Sub Suche_NameToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Suche_NameToolStripButton.Click
@@ -80,6 +88,15 @@ Public Class Form1
         eMail = "%22" & NameTextBox.Text & "%22%3c" & EMailTextBox.Text & "%3e"
 
         System.Diagnostics.Process.Start("mailto:" & eMail)
+
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+
+        ' The clipboard refuses an empty text, so an empty e-mail field copies nothing.
+        If EMailTextBox.Text <> "" Then
+            My.Computer.Clipboard.SetText(EMailTextBox.Text)
+        End If
 
     End Sub
 

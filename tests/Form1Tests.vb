@@ -23,4 +23,107 @@ Public Class Form1Tests
         Assert.Equal("Ort Max Muster", Form1.OrtTextBox.Text)
         Assert.Same(Form1.NameToolStripTextBox.Control, Form1.ActiveControl)
     End Sub
+
+    <Fact>
+    Public Sub NavigatorBlättertDurchDieKontakte()
+        Form1.BindingNavigatorMoveNextItem.PerformClick()
+        Assert.Equal("Erika Beispiel", Form1.NameTextBox.Text)
+        Form1.BindingNavigatorMoveLastItem.PerformClick()
+        Assert.Equal("Hans Test", Form1.NameTextBox.Text)
+        Assert.Equal("3", Form1.BindingNavigatorPositionItem.Text)
+        Assert.Contains("3", Form1.BindingNavigatorCountItem.Text)
+        Form1.BindingNavigatorMovePreviousItem.PerformClick()
+        Assert.Equal("Erika Beispiel", Form1.NameTextBox.Text)
+        Form1.BindingNavigatorMoveFirstItem.PerformClick()
+        Assert.Equal("Max Muster", Form1.NameTextBox.Text)
+    End Sub
+
+    <Fact>
+    Public Sub NeuerKontaktWirdMitEnterEingetipptUndGespeichert()
+        Form1.BindingNavigatorAddNewItem.PerformClick()
+        Dim felder As TextBox() = {Form1.NameTextBox, Form1.StraßeTextBox, Form1.NrTextBox, Form1.PLZTextBox, Form1.OrtTextBox, Form1.EMailTextBox, Form1.TelefonTextBox, Form1.HandyTextBox, Form1.BemerkungTextBox}
+        Assert.Equal("", Form1.NameTextBox.Text)
+        For i As Integer = 0 To felder.Length - 2
+            felder(i).Text = "Neu " & i
+            Drücken(felder(i), Keys.Enter)
+            Assert.Same(felder(i + 1), Form1.ActiveControl)
+        Next
+        Klicken(Form1.Controls("NameLabel"))
+        Assert.Same(Form1.NameTextBox, Form1.ActiveControl)
+
+        Form1.Tabelle1BindingNavigatorSaveItem.PerformClick()
+        Assert.Equal({"Max Muster", "Erika Beispiel", "Hans Test", "Neu 0"}, Datei.Namen())
+    End Sub
+
+    <Fact>
+    Public Sub GelöschterKontaktFehltNachDemSpeichern()
+        Form1.BindingNavigatorMoveNextItem.PerformClick()
+        Form1.BindingNavigatorDeleteItem.PerformClick()
+        Assert.Equal("Hans Test", Form1.NameTextBox.Text)
+        Form1.Tabelle1BindingNavigatorSaveItem.PerformClick()
+        Assert.Equal({"Max Muster", "Hans Test"}, Datei.Namen())
+    End Sub
+
+    <Fact>
+    Public Sub SpeichernÜbernimmtDieLaufendeEingabe()
+        Form1.NameTextBox.Select()
+        Form1.NameTextBox.Text = "Max Geändert"
+        Form1.Tabelle1BindingNavigatorSaveItem.PerformClick()
+        Assert.Equal({"Max Geändert", "Erika Beispiel", "Hans Test"}, Datei.Namen())
+    End Sub
+
+    <Fact>
+    Public Sub FehlerBeimSpeichernZeigtNummerUndBeschreibung()
+        File.Delete(Datei.Pfad)
+        Form1.NameTextBox.Select()
+        Form1.NameTextBox.Text = "Max Geändert"
+        Dim meldung As String = Bedienung.Beantworten(Nothing, Sub() Form1.Tabelle1BindingNavigatorSaveItem.PerformClick())
+        Assert.StartsWith("5" & vbNewLine, meldung)
+        Assert.EndsWith("no such table: Tabelle1", meldung)
+    End Sub
+
+    <Fact>
+    Public Sub SuchenUndEnterZeigenNurDiePassendenKontakte()
+        Form1.NameToolStripTextBox.Text = "Erika Beispiel"
+        Form1.Suche_NameToolStripButton.PerformClick()
+        Assert.Equal(1, Form1.Tabelle1BindingSource.Count)
+        Assert.Equal("Erika Beispiel", Form1.NameTextBox.Text)
+
+        Form1.NameToolStripTextBox.Text = "%Test"
+        Drücken(Form1.NameToolStripTextBox.Control, Keys.Enter)
+        Assert.Equal(1, Form1.Tabelle1BindingSource.Count)
+        Assert.Equal("Hans Test", Form1.NameTextBox.Text)
+    End Sub
+
+    <Fact>
+    Public Sub AlleZeigtNachDerSucheWiederJedenKontakt()
+        Form1.NameToolStripTextBox.Text = "Hans Test"
+        Form1.Suche_NameToolStripButton.PerformClick()
+        Form1.ToolStripLabel1.PerformClick()
+        Assert.Equal(3, Form1.Tabelle1BindingSource.Count)
+        Assert.Equal("Max Muster", Form1.NameTextBox.Text)
+    End Sub
+
+    <Fact>
+    Public Sub KopierenLegtDieVisitenkarteAbUndDieEMailAdresse()
+        Form1.StraßeTextBox.Text = "Hauptstraße"
+        Form1.NrTextBox.Text = "1"
+        Form1.PLZTextBox.Text = "12345"
+        Form1.Button1.PerformClick()
+        Assert.Equal("Max Muster" & vbNewLine & "Hauptstraße 1" & vbNewLine & "12345 Ort Max Muster", Clipboard.GetText())
+
+        Form1.EMailTextBox.Text = "max@example.org"
+        Form1.Button3.PerformClick()
+        Assert.Equal("max@example.org", Clipboard.GetText())
+        Form1.EMailTextBox.Text = ""
+        Form1.Button3.PerformClick()
+        Assert.Equal("max@example.org", Clipboard.GetText())
+    End Sub
+
+    <Fact>
+    Public Sub TabelleVerstecktDasFensterUndZeigtDieTabelle()
+        Form1.ToolStripLabel3.PerformClick()
+        Assert.False(Form1.Visible)
+        Assert.True(My.Forms.Form2.Visible)
+    End Sub
 End Class
