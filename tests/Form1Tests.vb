@@ -126,4 +126,35 @@ Public Class Form1Tests
         Assert.False(Form1.Visible)
         Assert.True(My.Forms.Form2.Visible)
     End Sub
+
+    <Fact>
+    Public Sub ÖffnenSchreibtEineEMailAnDenKontakt()
+        Form1.EMailTextBox.Text = "max@example.org"
+        Assert.Equal("mailto:%22Max Muster%22%3cmax@example.org%3e", Geöffnet(AddressOf Form1.Button2.PerformClick))
+    End Sub
+
+    <Fact>
+    Public Sub LinkÖffnetDieWebseite()
+        Assert.Equal("www.ralralia.de", Geöffnet(AddressOf Form1.ToolStripLabel2.PerformClick))
+    End Sub
+
+    ''' <summary>Clicks with a recording xdg-open first on the PATH; returns the target it was handed.</summary>
+    Private Shared Function Geöffnet(klick As Action) As String
+        Dim ordner As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        Dim ziel As String = Path.Combine(ordner, "ziel")
+        File.WriteAllText(Path.Combine(ordner, "xdg-open"), "#!/bin/sh" & vbLf & "printf '%s' ""$1"" > " & ziel & ".neu && mv " & ziel & ".neu " & ziel & vbLf)
+        Shell("chmod +x " & Path.Combine(ordner, "xdg-open"), AppWinStyle.Hide, True)
+        Dim suchpfad As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", ordner & ":" & suchpfad)
+        Try
+            klick()
+            For versuch As Integer = 1 To 100
+                If File.Exists(ziel) Then Return File.ReadAllText(ziel)
+                Threading.Thread.Sleep(50)
+            Next
+            Return Nothing
+        Finally
+            Environment.SetEnvironmentVariable("PATH", suchpfad)
+        End Try
+    End Function
 End Class
