@@ -4,15 +4,22 @@ Public Class Form2
 
     Private Sub Tabelle1BindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tabelle1BindingNavigatorSaveItem.Click
         ' Validate and EndEdit commit the cell and row being edited, otherwise UpdateAll would
-        ' miss them.
+        ' miss them; under Mono, Validate does nothing, so the grid ends the cell's edit itself.
         Me.Validate()
+        Me.Tabelle1DataGridView.EndEdit()
         Me.Tabelle1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.DbKontakteDataSet)
+        ' Under Mono the grid shows an extra empty line for each added row that is committed;
+        ' a reset draws it again from the table.
+        Me.Tabelle1BindingSource.ResetBindings(False)
 
     End Sub
 
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        ' The grid is bound again once the rows are loaded: under Mono, a bound grid that sees the
+        ' table go from empty to filled adds an empty row and shows none of the loaded ones.
+        Me.Tabelle1DataGridView.DataSource = Nothing
         Dim sPath As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\RALRALIA\SDatenbank-Kontakte\dbKontakte.mdb"
         If File.Exists(sPath) = True Then
             Tabelle1TableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & sPath & ";Persist Security Info=True;Jet OLEDB:Database Password=<<PASSWORT>>"
@@ -23,7 +30,15 @@ Public Class Form2
         End If
 
         Me.Tabelle1TableAdapter.Fill(Me.DbKontakteDataSet.Tabelle1)
+        Me.Tabelle1DataGridView.DataSource = Me.Tabelle1BindingSource
 
+    End Sub
+
+    Private Sub Tabelle1BindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Tabelle1BindingSource.ListChanged
+        ' An added row becomes the current one, so that saving ends its edit and writes it.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+            Me.Tabelle1BindingSource.Position = e.NewIndex
+        End If
     End Sub
 
     Private Sub Form2_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
@@ -49,6 +64,8 @@ Public Class Form2
                     MsgBox("Fehler beim Hinzufügen Nr:" & Err.Number & vbNewLine & Err.Description)
                 End Try
             Next
+            ' As after saving: the reset keeps the grid from showing extra empty lines under Mono.
+            Tabelle1BindingSource.ResetBindings(False)
         End If
 
 

@@ -1,0 +1,69 @@
+''' <summary>Form2 as the program opens it from Form1's "Tabelle", on the test run's data file.</summary>
+Public Class Form2Tests
+    Implements IDisposable
+
+    Private ReadOnly Form1 As Form1
+    Private ReadOnly Form2 As Form2
+
+    Public Sub New()
+        Datei.Anlegen("Max Muster", "Erika Beispiel", "Hans Test")
+        Form1 = My.Forms.Form1
+        Form1.Show()
+        Form1.ToolStripLabel3.PerformClick()
+        Form2 = My.Forms.Form2
+        Application.DoEvents()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        My.Forms.Form2 = Nothing
+        My.Forms.Form1 = Nothing
+    End Sub
+
+    <Fact>
+    Public Sub TabelleZeigtJedenKontakt()
+        Dim tabelle As DataGridView = Form2.Tabelle1DataGridView
+        Assert.Equal({"ID", "Name", "Straße", "Nr", "PLZ", "Ort", "eMail", "Telefon", "Handy", "Bemerkung"}, tabelle.Columns.Cast(Of DataGridViewColumn)().Select(Function(spalte) spalte.HeaderText))
+        Assert.Equal({"Max Muster", "Erika Beispiel", "Hans Test"}, tabelle.Rows.Cast(Of DataGridViewRow)().Where(Function(zeile) Not zeile.IsNewRow).Select(Function(zeile) zeile.Cells(1).Value))
+        Assert.Equal("Ort Erika Beispiel", tabelle.Rows(1).Cells(5).Value)
+    End Sub
+
+    <Fact>
+    Public Sub BearbeiteteZelleNeueUndGelöschteZeilenWerdenGespeichert()
+        Dim tabelle As DataGridView = Form2.Tabelle1DataGridView
+        Form2.BindingNavigatorDeleteItem.PerformClick()
+        Form2.BindingNavigatorAddNewItem.PerformClick()
+        tabelle.CurrentCell = tabelle.Rows(0).Cells(1)
+        tabelle.BeginEdit(True)
+        tabelle.EditingControl.Text = "Erika Neu"
+        Form2.Tabelle1BindingNavigatorSaveItem.PerformClick()
+        Assert.Equal({"Erika Neu", "Hans Test", ""}, Datei.Namen())
+    End Sub
+
+    <Fact>
+    Public Sub MehrereHinzufügenFügtSovieleLeereZeilenAn()
+        Dim frage As String = Bedienung.Beantworten("3", AddressOf Form2.ToolStripLabel1.PerformClick)
+        Assert.Equal("Wie viele Datensätze möchten Sie Hinzufügen?:", frage)
+        Assert.Equal(6, Form2.Tabelle1BindingSource.Count)
+        Assert.Equal(7, Form2.Tabelle1DataGridView.Rows.Count)
+        Bedienung.Beantworten("abc", AddressOf Form2.ToolStripLabel1.PerformClick)
+        Assert.Equal(6, Form2.Tabelle1BindingSource.Count)
+    End Sub
+
+    <Fact>
+    Public Sub ZurückZeigtDasHauptfensterMitDemGespeicherten()
+        Bedienung.Beantworten("2", AddressOf Form2.ToolStripLabel1.PerformClick)
+        Form2.Tabelle1BindingNavigatorSaveItem.PerformClick()
+        Form2.ToolStripLabel2.PerformClick()
+        Assert.False(Form2.Visible)
+        Assert.True(Form1.Visible)
+        Assert.Equal(5, Form1.Tabelle1BindingSource.Count)
+        Assert.Equal(5, Datei.Namen().Length)
+    End Sub
+
+    <Fact>
+    Public Sub SchließenZeigtDasHauptfensterWieder()
+        Assert.False(Form1.Visible)
+        Form2.Close()
+        Assert.True(Form1.Visible)
+    End Sub
+End Class
