@@ -22,6 +22,7 @@ Public Class Form1
         Me.MaximizeBox = False
 
         Me.NameToolStripTextBox.Select()
+        ' Under Mono, Select on a ToolStrip item does not move the focus while the form loads.
         Me.ActiveControl = Me.NameToolStripTextBox.Control
 
     End Sub

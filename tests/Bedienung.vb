@@ -40,3 +40,25 @@ Module Bedienung
         Return gesehen
     End Function
 End Module
+
+''' <summary>
+''' Form1 shown as at the start, through the program's default instance, on a fresh data file
+''' with three contacts; both windows are thrown away after each test.
+''' </summary>
+Public MustInherit Class Fenster
+    Implements IDisposable
+
+    Protected ReadOnly Form1 As Form1
+
+    Protected Sub New()
+        Datei.Anlegen("Max Muster", "Erika Beispiel", "Hans Test")
+        Form1 = My.Forms.Form1
+        Form1.Show()
+        Application.DoEvents()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        My.Forms.Form2 = Nothing
+        My.Forms.Form1 = Nothing
+    End Sub
+End Class

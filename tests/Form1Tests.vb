@@ -1,20 +1,6 @@
 ''' <summary>Form1 as the program shows it at the start, on the test run's data file.</summary>
 Public Class Form1Tests
-    Implements IDisposable
-
-    Private ReadOnly Form1 As Form1
-
-    Public Sub New()
-        Datei.Anlegen("Max Muster", "Erika Beispiel", "Hans Test")
-        Form1 = My.Forms.Form1
-        Form1.Show()
-        Application.DoEvents()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        My.Forms.Form2 = Nothing
-        My.Forms.Form1 = Nothing
-    End Sub
+    Inherits Fenster
 
     <Fact>
     Public Sub StartZeigtDenErstenKontaktUndFokussiertDieSuche()

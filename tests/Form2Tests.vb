@@ -1,22 +1,13 @@
 ''' <summary>Form2 as the program opens it from Form1's "Tabelle", on the test run's data file.</summary>
 Public Class Form2Tests
-    Implements IDisposable
+    Inherits Fenster
 
-    Private ReadOnly Form1 As Form1
     Private ReadOnly Form2 As Form2
 
     Public Sub New()
-        Datei.Anlegen("Max Muster", "Erika Beispiel", "Hans Test")
-        Form1 = My.Forms.Form1
-        Form1.Show()
         Form1.ToolStripLabel3.PerformClick()
         Form2 = My.Forms.Form2
         Application.DoEvents()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        My.Forms.Form2 = Nothing
-        My.Forms.Form1 = Nothing
     End Sub
 
     <Fact>
