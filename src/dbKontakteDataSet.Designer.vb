@@ -100,7 +100,6 @@ Namespace dbKontakteDataSetTableAdapters
             Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
             ' Der CommandBuilder erzeugt INSERT, UPDATE und DELETE aus dem SELECT des Adapters.
             Dim builder As New Global.System.Data.OleDb.OleDbCommandBuilder(Me._adapter)
-            Me._adapter.SelectCommand = Me.CommandCollection(0)
         End Sub
 
         Private Sub InitCommandCollection()
@@ -155,7 +154,6 @@ Namespace dbKontakteDataSetTableAdapters
 
         Public Enum UpdateOrderOption
             InsertUpdateDelete = 0
-            UpdateInsertDelete = 1
         End Enum
     End Class
 End Namespace
