@@ -20,6 +20,9 @@ Public Class Form1
         End If
         Me.MinimizeBox = False
         Me.MaximizeBox = False
+        ' Mono draws a transparent tool strip black; on Windows the form's gray shows through.
+        Me.Tabelle1BindingNavigator.BackColor = Me.BackColor
+        Me.Suche_NameToolStrip.BackColor = Me.BackColor
 
         Me.NameToolStripTextBox.Select()
         ' Under Mono, Select on a ToolStrip item does not move the focus while the form loads.
