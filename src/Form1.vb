@@ -23,6 +23,13 @@ Public Class Form1
         ' Mono draws a transparent tool strip black; on Windows the form's gray shows through.
         Me.Tabelle1BindingNavigator.BackColor = Me.BackColor
         Me.Suche_NameToolStrip.BackColor = Me.BackColor
+        ' Each field writes into its contact as it is typed: under Mono, moving to another contact
+        ' or adding one does not take over the value still being typed.
+        For Each Feld As Control In Me.Controls
+            For Each Bindung As Binding In Feld.DataBindings
+                Bindung.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
+            Next
+        Next
 
         Me.NameToolStripTextBox.Select()
         ' Under Mono, Select on a ToolStrip item does not move the focus while the form loads.
@@ -32,9 +39,8 @@ Public Class Form1
 
     Private Sub Tabelle1BindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tabelle1BindingNavigatorSaveItem.Click
         Try
-            ' ValidateChildren and EndEdit commit the value still being typed into the current row;
-            ' without them Update would miss that edit.
-            Me.ValidateChildren()
+            ' EndEdit commits the value still being typed into the current row; without it Update
+            ' would miss that edit.
             Me.Tabelle1BindingSource.EndEdit()
             Me.Tabelle1TableAdapter.Update(Me.DbKontakteDataSet.Tabelle1)
         Catch ex As Exception

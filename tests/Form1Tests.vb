@@ -59,6 +59,15 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub BlätternÜbernimmtDieLaufendeEingabe()
+        Form1.NameTextBox.Select()
+        Form1.NameTextBox.Text = "Max Geändert"
+        Form1.BindingNavigatorMoveNextItem.PerformClick()
+        Form1.Tabelle1BindingNavigatorSaveItem.PerformClick()
+        Assert.Equal({"Max Geändert", "Erika Beispiel", "Hans Test"}, Datei.Namen())
+    End Sub
+
+    <Fact>
     Public Sub FehlerBeimSpeichernZeigtNummerUndBeschreibung()
         File.Delete(Datei.Pfad)
         Form1.NameTextBox.Select()
