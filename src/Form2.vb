@@ -38,7 +38,17 @@ Public Class Form2
         ' An added row becomes the current one, so that saving ends its edit and writes it.
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
             Me.Tabelle1BindingSource.Position = e.NewIndex
+        ElseIf e.ListChangedType = System.ComponentModel.ListChangedType.ItemDeleted Then
+            ' The row is gone, so the grid gets its new line back (see the delete item's Click).
+            Me.Tabelle1DataGridView.AllowUserToAddRows = True
         End If
+    End Sub
+
+    Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
+        ' This runs before the navigator deletes the row. Under Mono the grid moves from a deleted
+        ' last row onto its new line, which starts an empty contact; without the new line it moves
+        ' to the row above.
+        Me.Tabelle1DataGridView.AllowUserToAddRows = False
     End Sub
 
     Private Sub Form2_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing

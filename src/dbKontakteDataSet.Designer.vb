@@ -100,6 +100,18 @@ Namespace dbKontakteDataSetTableAdapters
             Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
             ' Der CommandBuilder erzeugt INSERT, UPDATE und DELETE aus dem SELECT des Adapters.
             Dim builder As New Global.System.Data.OleDb.OleDbCommandBuilder(Me._adapter)
+            AddHandler Me._adapter.RowUpdated, AddressOf Me.Adapter_RowUpdated
+        End Sub
+
+        ' Jet vergibt die ID einer neuen Zeile erst in der Datei. @@IDENTITY auf derselben Verbindung
+        ' liest sie in die Zeile zurück, damit ein späteres UPDATE oder DELETE die Zeile findet.
+        Private Sub Adapter_RowUpdated(ByVal sender As Object, ByVal e As Global.System.Data.Common.RowUpdatedEventArgs)
+            If (e.StatementType = Global.System.Data.StatementType.Insert) Then
+                Dim identity As New Global.System.Data.OleDb.OleDbCommand()
+                identity.Connection = Me.Connection
+                identity.CommandText = "SELECT @@IDENTITY"
+                e.Row("ID") = identity.ExecuteScalar()
+            End If
         End Sub
 
         Private Sub InitCommandCollection()

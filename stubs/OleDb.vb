@@ -26,9 +26,14 @@ Namespace Global.System.Data.OleDb
 
         Public WriteOnly Property CommandText As String
             Set(value As String)
-                Sqlite.CommandText = value
+                ' Jet's @@IDENTITY, the last key that this connection inserted, is SQLite's last_insert_rowid().
+                Sqlite.CommandText = value.Replace("@@IDENTITY", "last_insert_rowid()")
             End Set
         End Property
+
+        Public Function ExecuteScalar() As Object
+            Return Sqlite.ExecuteScalar()
+        End Function
 
         Public ReadOnly Property Parameters As Global.Mono.Data.Sqlite.SqliteParameterCollection
             Get
@@ -40,6 +45,12 @@ Namespace Global.System.Data.OleDb
     Public Class OleDbDataAdapter
         Friend ReadOnly Sqlite As New Global.Mono.Data.Sqlite.SqliteDataAdapter()
         Private _selectCommand As OleDbCommand
+
+        Public Event RowUpdated As EventHandler(Of Common.RowUpdatedEventArgs)
+
+        Public Sub New()
+            AddHandler Sqlite.RowUpdated, Sub(sender, e) RaiseEvent RowUpdated(Me, e)
+        End Sub
 
         Public Property SelectCommand As OleDbCommand
             Get

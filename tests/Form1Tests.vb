@@ -68,6 +68,16 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub NeuerKontaktLässtSichNachDemSpeichernÄndern()
+        Form1.BindingNavigatorAddNewItem.PerformClick()
+        Form1.NameTextBox.Text = "Ida Igel"
+        Form1.Tabelle1BindingNavigatorSaveItem.PerformClick()
+        Form1.NameTextBox.Text = "Ida Igelmann"
+        Assert.Null(Bedienung.Beantworten(Nothing, AddressOf Form1.Tabelle1BindingNavigatorSaveItem.PerformClick))
+        Assert.Equal({"Max Muster", "Erika Beispiel", "Hans Test", "Ida Igelmann"}, Datei.Namen())
+    End Sub
+
+    <Fact>
     Public Sub FehlerBeimSpeichernZeigtNummerUndBeschreibung()
         File.Delete(Datei.Pfad)
         Form1.NameTextBox.Select()

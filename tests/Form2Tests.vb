@@ -41,6 +41,15 @@ Public Class Form2Tests
     End Sub
 
     <Fact>
+    Public Sub NeueZeileLässtSichNachDemSpeichernLöschen()
+        Bedienung.Beantworten("2", AddressOf Form2.ToolStripLabel1.PerformClick)
+        Form2.Tabelle1BindingNavigatorSaveItem.PerformClick()
+        Form2.BindingNavigatorDeleteItem.PerformClick()
+        Form2.Tabelle1BindingNavigatorSaveItem.PerformClick()
+        Assert.Equal({"Max Muster", "Erika Beispiel", "Hans Test", ""}, Datei.Namen())
+    End Sub
+
+    <Fact>
     Public Sub ZurückZeigtDasHauptfensterMitDemGespeicherten()
         Bedienung.Beantworten("2", AddressOf Form2.ToolStripLabel1.PerformClick)
         Form2.Tabelle1BindingNavigatorSaveItem.PerformClick()
