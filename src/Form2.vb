@@ -44,6 +44,18 @@ Public Class Form2
         End If
     End Sub
 
+    Private Sub Tabelle1DataGridView_CellEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Tabelle1DataGridView.CellEnter
+        ' Entering the grid's new line starts a contact there, as the navigator's add does. Under
+        ' Mono the grid would start it itself, often along with a second, empty one, and lose the
+        ' row being typed; taking its new line away while the row is added keeps it out of that.
+        If e.RowIndex = Me.Tabelle1BindingSource.Count Then
+            Me.Tabelle1DataGridView.AllowUserToAddRows = False
+            Me.Tabelle1BindingSource.AddNew()
+            Me.Tabelle1DataGridView.AllowUserToAddRows = True
+            Me.Tabelle1DataGridView.CurrentCell = Me.Tabelle1DataGridView.Rows(e.RowIndex).Cells(e.ColumnIndex)
+        End If
+    End Sub
+
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
         ' This runs before the navigator deletes the row. Under Mono the grid moves from a deleted
         ' last row onto its new line, which starts an empty contact; without the new line it moves

@@ -50,6 +50,28 @@ Public Class Form2Tests
     End Sub
 
     <Fact>
+    Public Sub InDieNeueZeileGetippterKontaktWirdEinmalGespeichert()
+        InDieNeueZeileTippen(Form2, "Hugo Hut")
+        Assert.Equal({"Max Muster", "Erika Beispiel", "Hans Test", "Hugo Hut"}, Datei.Namen())
+
+        ' The same in a table window opened again, on an empty data file.
+        Form2.Close()
+        Datei.Anlegen()
+        Form1.ToolStripLabel3.PerformClick()
+        InDieNeueZeileTippen(My.Forms.Form2, "Fritz Frei")
+        Assert.Equal({"Fritz Frei"}, Datei.Namen())
+    End Sub
+
+    ''' <summary>A click into the Name cell of the grid's new line, the name typed there, then save.</summary>
+    Private Shared Sub InDieNeueZeileTippen(fenster As Form2, name As String)
+        Dim tabelle As DataGridView = fenster.Tabelle1DataGridView
+        tabelle.CurrentCell = tabelle.Rows(tabelle.NewRowIndex).Cells(1)
+        tabelle.BeginEdit(True)
+        tabelle.EditingControl.Text = name
+        fenster.Tabelle1BindingNavigatorSaveItem.PerformClick()
+    End Sub
+
+    <Fact>
     Public Sub ZurückZeigtDasHauptfensterMitDemGespeicherten()
         Bedienung.Beantworten("2", AddressOf Form2.ToolStripLabel1.PerformClick)
         Form2.Tabelle1BindingNavigatorSaveItem.PerformClick()
