@@ -51,20 +51,13 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub SpeichernÜbernimmtDieLaufendeEingabe()
-        Form1.NameTextBox.Select()
-        Form1.NameTextBox.Text = "Max Geändert"
-        Form1.Tabelle1BindingNavigatorSaveItem.PerformClick()
-        Assert.Equal({"Max Geändert", "Erika Beispiel", "Hans Test"}, Datei.Namen())
-    End Sub
-
-    <Fact>
-    Public Sub BlätternÜbernimmtDieLaufendeEingabe()
+    Public Sub BlätternUndSpeichernÜbernehmenDieLaufendeEingabe()
         Form1.NameTextBox.Select()
         Form1.NameTextBox.Text = "Max Geändert"
         Form1.BindingNavigatorMoveNextItem.PerformClick()
+        Form1.NameTextBox.Text = "Erika Geändert"
         Form1.Tabelle1BindingNavigatorSaveItem.PerformClick()
-        Assert.Equal({"Max Geändert", "Erika Beispiel", "Hans Test"}, Datei.Namen())
+        Assert.Equal({"Max Geändert", "Erika Geändert", "Hans Test"}, Datei.Namen())
     End Sub
 
     <Fact>
