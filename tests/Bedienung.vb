@@ -60,5 +60,9 @@ Public MustInherit Class Fenster
     Public Sub Dispose() Implements IDisposable.Dispose
         My.Forms.Form2 = Nothing
         My.Forms.Form1 = Nothing
+        ' Mono finalizes what the windows leave on a thread of its own; doing it here, between the
+        ' tests, keeps it from running beside the next test's window code.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 End Class
