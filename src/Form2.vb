@@ -29,7 +29,6 @@ Public Class Form2
 
         End If
 
-        Me.Tabelle1TableAdapter.Fill(Me.DbKontakteDataSet.Tabelle1)
         Me.Tabelle1DataGridView.DataSource = Me.Tabelle1BindingSource
 
     End Sub

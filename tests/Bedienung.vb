@@ -50,6 +50,11 @@ Public MustInherit Class Fenster
 
     Protected ReadOnly Form1 As Form1
 
+    ''' <summary>An error in a window's event fails the test; Mono would report it and close every window.</summary>
+    Shared Sub New()
+        AddHandler Application.ThreadException, Sub(sender, e) Throw e.Exception
+    End Sub
+
     Protected Sub New()
         Datei.Anlegen("Max Muster", "Erika Beispiel", "Hans Test")
         Form1 = My.Forms.Form1

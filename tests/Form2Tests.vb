@@ -16,6 +16,13 @@ Public Class Form2Tests
         Assert.Equal({"ID", "Name", "Straße", "Nr", "PLZ", "Ort", "eMail", "Telefon", "Handy", "Bemerkung"}, tabelle.Columns.Cast(Of DataGridViewColumn)().Select(Function(spalte) spalte.HeaderText))
         Assert.Equal({"Max Muster", "Erika Beispiel", "Hans Test"}, tabelle.Rows.Cast(Of DataGridViewRow)().Where(Function(zeile) Not zeile.IsNewRow).Select(Function(zeile) zeile.Cells(1).Value))
         Assert.Equal("Ort Erika Beispiel", tabelle.Rows(1).Cells(5).Value)
+
+        ' Without the data file the table window warns and stays empty.
+        Form2.Close()
+        File.Delete(Datei.Pfad)
+        Dim meldung As String = Bedienung.Beantworten(Nothing, AddressOf Form1.ToolStripLabel3.PerformClick)
+        Assert.StartsWith("Datenbankdatei mdb fehlt!", meldung)
+        Assert.Equal(0, My.Forms.Form2.Tabelle1BindingSource.Count)
     End Sub
 
     <Fact>
