@@ -98,9 +98,17 @@ Public Class Form2
 
     Private Sub ToolStripLabel2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripLabel2.Click
         ' Refills the main window's data from the database so it shows what was saved here; edits
-        ' not yet saved in this window do not appear there.
+        ' not yet saved in this window do not appear there. Without such edits this window is closed,
+        ' so that it reads the database again, with what the main window saved since, when it is
+        ' opened next; with them it is only hidden, and keeps them.
         Form1.Tabelle1TableAdapter.Fill(Form1.DbKontakteDataSet.Tabelle1)
-        Me.Hide()
+        Me.Tabelle1DataGridView.EndEdit()
+        Me.Tabelle1BindingSource.EndEdit()
+        If Me.DbKontakteDataSet.HasChanges Then
+            Me.Hide()
+        Else
+            Me.Close()
+        End If
         Form1.Show()
     End Sub
 End Class

@@ -87,6 +87,17 @@ Public Class Form2Tests
         Assert.True(Form1.Visible)
         Assert.Equal(5, Form1.Tabelle1BindingSource.Count)
         Assert.Equal(5, Datei.Namen().Length)
+
+        ' Opened again, the table shows what the main window saved since; edits not yet saved in
+        ' the table stay there when it is left.
+        Form1.NameTextBox.Text = "Max Neu"
+        Form1.Tabelle1BindingNavigatorSaveItem.PerformClick()
+        Form1.ToolStripLabel3.PerformClick()
+        Assert.Equal("Max Neu", My.Forms.Form2.Tabelle1DataGridView.Rows(0).Cells(1).Value)
+        Bedienung.Beantworten("1", AddressOf My.Forms.Form2.ToolStripLabel1.PerformClick)
+        My.Forms.Form2.ToolStripLabel2.PerformClick()
+        Form1.ToolStripLabel3.PerformClick()
+        Assert.Equal(6, My.Forms.Form2.Tabelle1BindingSource.Count)
     End Sub
 
     <Fact>
